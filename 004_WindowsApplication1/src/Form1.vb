@@ -23,6 +23,6 @@ Public Class Form1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-
+        TextBox1.Text = Today
     End Sub
 End Class

@@ -38,4 +38,12 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DatumButtonPutsBackTodaysDate()
+        Using form = Shown()
+            form.TextBox1.Text = New Date(2000, 1, 1).ToShortDateString()
+            form.Button2.PerformClick()
+            Assert.Equal(Today, CDate(form.TextBox1.Text))
+        End Using
+    End Sub
 End Class
