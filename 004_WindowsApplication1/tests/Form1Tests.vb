@@ -20,7 +20,7 @@ Public Class Form1Tests
     <InlineData(3, 20, "ZIMA"), InlineData(3, 21, "JARO"), InlineData(6, 20, "JARO"), InlineData(6, 21, "LÉTO")>
     <InlineData(9, 22, "LÉTO"), InlineData(9, 23, "PODZIM"), InlineData(12, 20, "PODZIM"), InlineData(12, 21, "ZIMA")>
     <InlineData(11, 15, "PODZIM")>
-    Public Sub SeasonOfTypedDate(month As Integer, day As Integer, season As String)
+    Public Sub SeasonOfTypedDate(ByVal month As Integer, ByVal day As Integer, ByVal season As String)
         Using form = Shown()
             form.TextBox1.Text = New Date(2023, month, day).ToShortDateString()
             form.Button1.PerformClick()
