@@ -3,7 +3,11 @@ Public Class Form1
     Dim datum As Date
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' The text converts to a date by the current culture; text that is not a date throws here.
+        ' The text converts to a date by the current culture; text that is not a date is reported in "Období".
+        If Not IsDate(TextBox1.Text) Then
+            TextBox2.Text = "Neplatné datum"
+            Exit Sub
+        End If
         datum = TextBox1.Text
         Dim den = Day(datum)
         Dim mesic = Month(datum)

@@ -29,12 +29,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TextThatIsNotADateThrowsAndKeepsSeason()
+    Public Sub TextThatIsNotADateIsReported()
         Using form = Shown()
             form.TextBox2.Text = "JARO"
             form.TextBox1.Text = "not a date"
-            Assert.Throws(Of InvalidCastException)(Sub() form.Button1.PerformClick())
-            Assert.Equal("JARO", form.TextBox2.Text)
+            form.Button1.PerformClick()
+            Assert.Equal("Neplatné datum", form.TextBox2.Text)
         End Using
     End Sub
 
