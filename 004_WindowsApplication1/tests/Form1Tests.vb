@@ -31,7 +31,6 @@ Public Class Form1Tests
     <Fact>
     Public Sub TextThatIsNotADateIsReported()
         Using form = Shown()
-            form.TextBox2.Text = "JARO"
             form.TextBox1.Text = "not a date"
             form.Button1.PerformClick()
             Assert.Equal("Neplatné datum", form.TextBox2.Text)
