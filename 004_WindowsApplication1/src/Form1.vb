@@ -21,9 +21,7 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim dnesdatum
-        dnesdatum = Today
-        TextBox1.Text = dnesdatum
+        TextBox1.Text = Today
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
